@@ -1,5 +1,21 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Class MainFrm
     Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
@@ -366,6 +382,7 @@ Partial Class MainFrm
         '
         't_EasyMark
         '
+        Me.t_EasyMark.DropDown = Me.ctx_Marking
         Me.t_EasyMark.Image = CType(resources.GetObject(""), System.Drawing.Image)
         Me.t_EasyMark.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.t_EasyMark.Name = ""
@@ -431,6 +448,7 @@ Partial Class MainFrm
         '
         't_Delete
         '
+        Me.t_Delete.DropDown = Me.ctx_Delete
         Me.t_Delete.Image = CType(resources.GetObject(""), System.Drawing.Image)
         Me.t_Delete.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.t_Delete.Name = ""
@@ -897,5 +915,98 @@ Partial Class MainFrm
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents mnu_File As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_Search As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuCancel As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents sepFile1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents SkinSToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_System As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents sepFile2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnu_Blue2010 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_Black2010 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_Silver2010 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnu_Blue2007 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_Black2007 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_Silver2007 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents sepSkin2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnu_SparkleBlue As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_SparkleOrange As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_SparklePurple As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnu_Exit As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_Settings As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_Help As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_Register As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents sepHelp1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnu_Support As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_CreateTicket As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnu_About As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents lblProgress As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents lblStatus As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents t_Search As System.Windows.Forms.ToolStripButton
+    Friend WithEvents t_Cancel As System.Windows.Forms.ToolStripButton
+    Friend WithEvents t_sep As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents t_EasyMark As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents CutToolStripButton As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents t_CopyTo As System.Windows.Forms.ToolStripSplitButton
+    Friend WithEvents mnu_cLastPath As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents sepCopy As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnu_cBrowse As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents t_MoveTo As System.Windows.Forms.ToolStripSplitButton
+    Friend WithEvents mnu_mLastPath As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnu_mBrowse As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents t_Delete As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents KryptonManager1 As ComponentFactory.Krypton.Toolkit.KryptonManager
+    Friend WithEvents KryptonPanel1 As ComponentFactory.Krypton.Toolkit.KryptonPanel
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents ResultList As ComponentFactory.Krypton.Toolkit.KryptonDataGridView
+    Friend WithEvents cPlay As ComponentFactory.Krypton.Toolkit.KryptonDataGridViewButtonColumn
+    Friend WithEvents ctx As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents m_Play As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Sep11 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents m_Copy As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents m_Move As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents m_Delete As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents sepResults As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents m_Open As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents m_OpenFolder As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Grp1 As ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup
+    Friend WithEvents TableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents lst_Folders As ComponentFactory.Krypton.Toolkit.KryptonListBox
+    Friend WithEvents lnk_AddPath As ComponentFactory.Krypton.Toolkit.KryptonLinkLabel
+    Friend WithEvents chk_SubFolders As ComponentFactory.Krypton.Toolkit.KryptonCheckBox
+    Friend WithEvents lnk_Remove As ComponentFactory.Krypton.Toolkit.KryptonLinkLabel
+    Friend WithEvents Grp2 As ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup
+    Friend WithEvents TableLayoutPanel3 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents txt_FileName As ComponentFactory.Krypton.Toolkit.KryptonNumericUpDown
+    Friend WithEvents txt_Title As ComponentFactory.Krypton.Toolkit.KryptonNumericUpDown
+    Friend WithEvents txt_Artist As ComponentFactory.Krypton.Toolkit.KryptonNumericUpDown
+    Friend WithEvents chk_FileName As ComponentFactory.Krypton.Toolkit.KryptonCheckBox
+    Friend WithEvents chk_Title As ComponentFactory.Krypton.Toolkit.KryptonCheckBox
+    Friend WithEvents chk_Album As ComponentFactory.Krypton.Toolkit.KryptonCheckBox
+    Friend WithEvents chk_Artist As ComponentFactory.Krypton.Toolkit.KryptonCheckBox
+    Friend WithEvents txt_Album As ComponentFactory.Krypton.Toolkit.KryptonNumericUpDown
+    Friend WithEvents ctx_Marking As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents mnu_None As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents sepMark1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnu_Invert As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_MarkAll As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents sep4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnu_MarkSel As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu_UnmarkSel As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FolderBrowserDialog1 As System.Windows.Forms.FolderBrowserDialog
+    Friend WithEvents ctx_Delete As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents mnu_Recycle As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents sepDelete As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnu_Deletefiles As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BackgroundWorker1 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents Bgw2_BGW As System.ComponentModel.BackgroundWorker
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
 
 End Class
