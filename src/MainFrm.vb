@@ -258,8 +258,9 @@ Public Class MainFrm
                 Select Case Action
                     Case "Copy" : My.Computer.FileSystem.CopyFile(File, Target)
                     Case "Move" : My.Computer.FileSystem.MoveFile(File, Target)
-                    Case "Recycle" : My.Computer.FileSystem.DeleteFile(File, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.SendToRecycleBin)
-                    Case Else : My.Computer.FileSystem.DeleteFile(File, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+                    'FileIO.FileSystem, which My.Computer.FileSystem hands on to: Mono's My.Computer.FileSystem.DeleteFile with a RecycleOption takes the file for a folder
+                    Case "Recycle" : FileIO.FileSystem.DeleteFile(File, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.SendToRecycleBin)
+                    Case Else : FileIO.FileSystem.DeleteFile(File, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
                 End Select
                 Done.Add(File)
             Catch ex As Exception
@@ -306,7 +307,7 @@ Public Class MainFrm
         mnu_Settings.Checked = Not mnu_Settings.Checked
         Grp1.Visible = mnu_Settings.Checked
         Grp2.Visible = mnu_Settings.Checked
-        TableLayoutPanel1.RowStyles(0).SizeType = If(mnu_Settings.Checked, SizeType.Absolute, SizeType.AutoSize)
+        TableLayoutPanel1.RowStyles(0).Height = If(mnu_Settings.Checked, 163, 0)
     End Sub
 
     Private Sub Help_Click(sender As Object, e As EventArgs) Handles mnu_Register.Click, mnu_Support.Click, mnu_CreateTicket.Click

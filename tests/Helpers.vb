@@ -41,10 +41,14 @@ Module Helpers
         Loop
     End Sub
 
-    'Group and file of each listed row
     Function Search(Form As MainFrm) As String()
         Form.t_Search.PerformClick()
         WaitFor(Form.BackgroundWorker1)
+        Return Rows(Form)
+    End Function
+
+    'Group and file of each listed row
+    Function Rows(Form As MainFrm) As String()
         Return (From Row As DataGridViewRow In Form.ResultList.Rows Select CStr(Row.Cells("Group").Value & " " & Path.GetFileName(Row.Cells("File").Value))).ToArray()
     End Function
 
@@ -53,17 +57,17 @@ Module Helpers
         Control.GetType().GetMethod(Method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Control, {Args})
     End Sub
 
-    'The lines that the explorer.exe stand-in logs while Action runs
-    Function ExplorerLog(Count As Integer, Action As Action) As String()
+    'Asserts the lines, in any order, that the explorer.exe stand-in logs while Action runs
+    Sub AssertExplorerLog(Expected As String(), Action As Action)
         Dim Log = Path.Combine(NewFolder(), "explorer.log")
         Environment.SetEnvironmentVariable("EXPLORER_LOG", Log)
         Action()
         Dim Until = DateTime.Now.AddSeconds(10)
-        Do Until (IO.File.Exists(Log) AndAlso IO.File.ReadAllLines(Log).Length >= Count) OrElse DateTime.Now > Until
+        Do Until (File.Exists(Log) AndAlso File.ReadAllLines(Log).Length >= Expected.Length) OrElse DateTime.Now > Until
             Threading.Thread.Sleep(50)
         Loop
-        Return IO.File.ReadAllLines(Log)
-    End Function
+        Assert.Equal(Expected.OrderBy(Function(Line) Line), File.ReadAllLines(Log).OrderBy(Function(Line) Line))
+    End Sub
 
     'A form that has searched by title a folder of two pairs: a1 and a2, b1 and b2
     Function Searched(Folder As String) As MainFrm
