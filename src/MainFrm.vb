@@ -38,16 +38,13 @@ Public Class MainFrm
 #Region "Search"
 
     Private Sub mnu_Search_Click(sender As Object, e As EventArgs) Handles mnu_Search.Click, t_Search.Click
-        Dim Limits = {txt_FileName.Value, txt_Title.Value, txt_Artist.Value, txt_Album.Value}
-        Dim Ticked = {chk_FileName.Checked, chk_Title.Checked, chk_Artist.Checked, chk_Album.Checked}
+        'An unticked criterion's limit is 0; a ticked one's is at least 50
+        Dim Limits = {If(chk_FileName.Checked, txt_FileName.Value, 0D), If(chk_Title.Checked, txt_Title.Value, 0D), If(chk_Artist.Checked, txt_Artist.Value, 0D), If(chk_Album.Checked, txt_Album.Value, 0D)}
         If lst_Folders.Items.Count = 0 Then
             lblProgress.Text = "No folder to search: add one."
-        ElseIf Not Ticked.Contains(True) Then
+        ElseIf Limits.All(Function(Limit) Limit = 0) Then
             lblProgress.Text = "No criterion ticked: tick one."
         Else
-            For i = 0 To 3
-                If Not Ticked(i) Then Limits(i) = 0
-            Next
             ResultList.Rows.Clear()
             lblStatus.Text = ""
             SetBusy(True)
