@@ -115,7 +115,7 @@ Partial Class MainFrm
         Me.sepDelete = New System.Windows.Forms.ToolStripSeparator()
         Me.mnu_Deletefiles = New System.Windows.Forms.ToolStripMenuItem()
         Me.BackgroundWorker1 = New System.ComponentModel.BackgroundWorker()
-        Me.Bgw2_BGW = New System.ComponentModel.BackgroundWorker()
+        Me.BackgroundWorker2 = New System.ComponentModel.BackgroundWorker()
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.MenuStrip1.SuspendLayout()
         Me.StatusStrip1.SuspendLayout()
@@ -1006,7 +1006,7 @@ Partial Class MainFrm
     Friend WithEvents sepDelete As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents mnu_Deletefiles As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents BackgroundWorker1 As System.ComponentModel.BackgroundWorker
-    Friend WithEvents Bgw2_BGW As System.ComponentModel.BackgroundWorker
+    Friend WithEvents BackgroundWorker2 As System.ComponentModel.BackgroundWorker
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
 
 End Class

@@ -16,7 +16,7 @@ Public Class MainFrm
             ResultList.Columns.Add(Column, Column)
         Next
         BackgroundWorker1.WorkerSupportsCancellation = True
-        Bgw2_BGW.WorkerSupportsCancellation = True
+        BackgroundWorker2.WorkerSupportsCancellation = True
         mnu_Settings.Checked = True
         ShowSkin()
     End Sub
@@ -146,7 +146,7 @@ Public Class MainFrm
 
     Private Sub mnuCancel_Click(sender As Object, e As EventArgs) Handles mnuCancel.Click, t_Cancel.Click
         If BackgroundWorker1.IsBusy Then BackgroundWorker1.CancelAsync()
-        If Bgw2_BGW.IsBusy Then Bgw2_BGW.CancelAsync()
+        If BackgroundWorker2.IsBusy Then BackgroundWorker2.CancelAsync()
         Cancelled = True
         lblProgress.Text = "Cancelling..."
     End Sub
@@ -239,16 +239,16 @@ Public Class MainFrm
     Private Sub RunFileAction(Action As String, Folder As String)
         Dim Marked = From Row As DataGridViewRow In ResultList.Rows Where CBool(Row.Cells("Mark").Value) Select CStr(Row.Cells("File").Value)
         SetBusy(True)
-        Bgw2_BGW.RunWorkerAsync(New Object() {Action, Folder, Marked.ToArray()})
+        BackgroundWorker2.RunWorkerAsync(New Object() {Action, Folder, Marked.ToArray()})
     End Sub
 
-    Private Sub Bgw2_BGW_DoWork(sender As Object, e As DoWorkEventArgs) Handles Bgw2_BGW.DoWork
+    Private Sub BackgroundWorker2_DoWork(sender As Object, e As DoWorkEventArgs) Handles BackgroundWorker2.DoWork
         Dim Args = CType(e.Argument, Object())
         Dim Action = CStr(Args(0))
         Dim Done As New List(Of String)
         Dim Failed = 0
         For Each File As String In CType(Args(2), String())
-            If Bgw2_BGW.CancellationPending Then Exit For
+            If BackgroundWorker2.CancellationPending Then Exit For
             CurrentFile = File
             Dim Target = Path.Combine(CStr(Args(1)), Path.GetFileName(File))
             Try
@@ -267,7 +267,7 @@ Public Class MainFrm
         e.Result = New Object() {Action, Done, Failed}
     End Sub
 
-    Private Sub Bgw2_BGW_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles Bgw2_BGW.RunWorkerCompleted
+    Private Sub BackgroundWorker2_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles BackgroundWorker2.RunWorkerCompleted
         SetBusy(False)
         Dim Result = CType(e.Result, Object())
         Dim Done = CType(Result(1), List(Of String))

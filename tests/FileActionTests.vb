@@ -34,7 +34,7 @@ Public Class FileActionTests
             Dim LastPath = If(Move, Form.mnu_mLastPath, Form.mnu_cLastPath)
             LastPath.Text = Target
             LastPath.PerformClick()
-            WaitFor(Form.Bgw2_BGW)
+            WaitFor(Form.BackgroundWorker2)
             Assert.True(File.Exists(Path.Combine(Target, "a1.mp3")))
             Assert.Equal(Not Move, File.Exists(Path.Combine(Folder, "a1.mp3")))
             Assert.Equal("kept", File.ReadAllText(Path.Combine(Target, "a2.mp3")))
@@ -50,10 +50,10 @@ Public Class FileActionTests
         Using Form = Searched(Folder)
             Form.ResultList.Rows(0).Cells("Mark").Value = True
             Form.mnu_Recycle.PerformClick()
-            WaitFor(Form.Bgw2_BGW)
+            WaitFor(Form.BackgroundWorker2)
             Form.ResultList.Rows(2).Cells("Mark").Value = True
             Form.mnu_Deletefiles.PerformClick()
-            WaitFor(Form.Bgw2_BGW)
+            WaitFor(Form.BackgroundWorker2)
             Assert.Equal({"a2.mp3", "b1.mp3"}, Directory.GetFiles(Folder).Select(Function(F) Path.GetFileName(F)).OrderBy(Function(F) F))
             Assert.Equal({"1 a2.mp3", "2 b1.mp3"}, Rows(Form))
             Assert.Equal("1 files done, 0 failed", Form.lblStatus.Text)
