@@ -61,7 +61,7 @@ Partial Class MainFrm
         Me.t_Cancel = New System.Windows.Forms.ToolStripButton()
         Me.t_sep = New System.Windows.Forms.ToolStripSeparator()
         Me.t_EasyMark = New System.Windows.Forms.ToolStripDropDownButton()
-        Me.CutToolStripButton = New System.Windows.Forms.ToolStripSeparator()
+        Me.t_sep2 = New System.Windows.Forms.ToolStripSeparator()
         Me.t_CopyTo = New System.Windows.Forms.ToolStripSplitButton()
         Me.mnu_cLastPath = New System.Windows.Forms.ToolStripMenuItem()
         Me.sepCopy = New System.Windows.Forms.ToolStripSeparator()
@@ -349,7 +349,7 @@ Partial Class MainFrm
         '
         Me.ToolStrip1.Font = New System.Drawing.Font("", 9.0!)
         Me.ToolStrip1.ImageScalingSize = New System.Drawing.Size(24, 24)
-        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.t_Search, Me.t_Cancel, Me.t_sep, Me.t_EasyMark, Me.CutToolStripButton, Me.t_CopyTo, Me.t_MoveTo, Me.t_Delete})
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.t_Search, Me.t_Cancel, Me.t_sep, Me.t_EasyMark, Me.t_sep2, Me.t_CopyTo, Me.t_MoveTo, Me.t_Delete})
         Me.ToolStrip1.Location = New System.Drawing.Point(0, 24)
         Me.ToolStrip1.Name = ""
         Me.ToolStrip1.ShowItemToolTips = False
@@ -389,10 +389,10 @@ Partial Class MainFrm
         Me.t_EasyMark.Size = New System.Drawing.Size(97, 28)
         Me.t_EasyMark.Text = ""
         '
-        'CutToolStripButton
+        't_sep2
         '
-        Me.CutToolStripButton.Name = ""
-        Me.CutToolStripButton.Size = New System.Drawing.Size(6, 31)
+        Me.t_sep2.Name = ""
+        Me.t_sep2.Size = New System.Drawing.Size(6, 31)
         '
         't_CopyTo
         '
@@ -952,7 +952,7 @@ Partial Class MainFrm
     Friend WithEvents t_Cancel As System.Windows.Forms.ToolStripButton
     Friend WithEvents t_sep As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents t_EasyMark As System.Windows.Forms.ToolStripDropDownButton
-    Friend WithEvents CutToolStripButton As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents t_sep2 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents t_CopyTo As System.Windows.Forms.ToolStripSplitButton
     Friend WithEvents mnu_cLastPath As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents sepCopy As System.Windows.Forms.ToolStripSeparator
