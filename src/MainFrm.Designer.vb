@@ -457,7 +457,7 @@ Partial Class MainFrm
         '
         'KryptonManager1
         '
-        Me.KryptonManager1.GlobalPaletteMode = CType(6, ComponentFactory.Krypton.Toolkit.PaletteModeManager)
+        Me.KryptonManager1.GlobalPaletteMode = ComponentFactory.Krypton.Toolkit.PaletteModeManager.Office2007Silver
         '
         'KryptonPanel1
         '
@@ -641,7 +641,7 @@ Partial Class MainFrm
         '
         'chk_SubFolders
         '
-        Me.chk_SubFolders.LabelStyle = CType(0, ComponentFactory.Krypton.Toolkit.LabelStyle)
+        Me.chk_SubFolders.LabelStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.NormalControl
         Me.chk_SubFolders.Location = New System.Drawing.Point(3, 96)
         Me.chk_SubFolders.Name = ""
         Me.chk_SubFolders.Size = New System.Drawing.Size(89, 20)
@@ -740,7 +740,7 @@ Partial Class MainFrm
         'chk_FileName
         '
         Me.chk_FileName.Anchor = System.Windows.Forms.AnchorStyles.Left
-        Me.chk_FileName.LabelStyle = CType(0, ComponentFactory.Krypton.Toolkit.LabelStyle)
+        Me.chk_FileName.LabelStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.NormalControl
         Me.chk_FileName.Location = New System.Drawing.Point(13, 10)
         Me.chk_FileName.Name = ""
         Me.chk_FileName.Size = New System.Drawing.Size(131, 20)
@@ -751,7 +751,7 @@ Partial Class MainFrm
         'chk_Album
         '
         Me.chk_Album.Anchor = System.Windows.Forms.AnchorStyles.Left
-        Me.chk_Album.LabelStyle = CType(0, ComponentFactory.Krypton.Toolkit.LabelStyle)
+        Me.chk_Album.LabelStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.NormalControl
         Me.chk_Album.Location = New System.Drawing.Point(13, 100)
         Me.chk_Album.Name = ""
         Me.chk_Album.Size = New System.Drawing.Size(113, 20)
@@ -762,7 +762,7 @@ Partial Class MainFrm
         'chk_Title
         '
         Me.chk_Title.Anchor = System.Windows.Forms.AnchorStyles.Left
-        Me.chk_Title.LabelStyle = CType(0, ComponentFactory.Krypton.Toolkit.LabelStyle)
+        Me.chk_Title.LabelStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.NormalControl
         Me.chk_Title.Location = New System.Drawing.Point(13, 40)
         Me.chk_Title.Name = ""
         Me.chk_Title.Size = New System.Drawing.Size(100, 20)
@@ -773,7 +773,7 @@ Partial Class MainFrm
         'chk_Artist
         '
         Me.chk_Artist.Anchor = System.Windows.Forms.AnchorStyles.Left
-        Me.chk_Artist.LabelStyle = CType(0, ComponentFactory.Krypton.Toolkit.LabelStyle)
+        Me.chk_Artist.LabelStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.NormalControl
         Me.chk_Artist.Location = New System.Drawing.Point(13, 70)
         Me.chk_Artist.Name = ""
         Me.chk_Artist.Size = New System.Drawing.Size(106, 20)
